@@ -30,3 +30,35 @@ Public Interface ADirectorySoap
     <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ObtenerUsuario_AD", ReplyAction:="*")>  _
     Function ObtenerUsuario_AD(ByVal request As ObtenerUsuario_ADRequest) As ObtenerUsuario_ADResponse
 End Interface
+
+Public Class ValidaUsuarioRequest
+    Public usuario, password As String
+End Class
+
+Public Class ValidaUsuarioResponse
+    Public ValidaUsuarioResult As Boolean
+End Class
+
+Public Class ValidaUsuario_WebRequest
+    Public usuario, password As String
+End Class
+
+Public Class ValidaUsuario_WebResponse
+    Public ValidaUsuario_WebResult As Boolean
+End Class
+
+Public Class ValidaUsuario_ERPRequest
+    Public usuario, password As String
+End Class
+
+Public Class ValidaUsuario_ERPResponse
+    Public ValidaUsuario_ERPResult As Boolean
+End Class
+
+Public Class ObtenerUsuario_ADRequest
+    Public usuario As String
+End Class
+
+Public Class ObtenerUsuario_ADResponse
+    Public ObtenerUsuario_ADResult As String
+End Class
